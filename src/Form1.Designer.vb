@@ -1686,7 +1686,6 @@ Partial Class Form1
         '
         Me.mySerialport.BaudRate = 300
         Me.mySerialport.DataBits = 7
-        Me.mySerialport.ReceivedBytesThreshold = 5
         Me.mySerialport.RtsEnable = True
         Me.mySerialport.WriteBufferSize = 5000
         '
