@@ -19,6 +19,7 @@ Public Class Form1
     Private Const Unix1970 As Long = 25569
     Public buffer As String
     Private serialPort1 As Object
+    Private WithEvents monitor As SerialPortMonitor
 
     Public Delegate Sub WriteTextDelegate(ByVal Target As Label, ByVal Text As String)
     Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
@@ -29,6 +30,8 @@ Public Class Form1
         ' The designer seeds the list with "COM?", so index 0 exists even when no port is found,
         ' and the real ports follow it.
         serialbox.SelectedIndex = 0
+        monitor = New SerialPortMonitor(mySerialport)
+        AddHandler AppDomain.CurrentDomain.ProcessExit, AddressOf Form1_ProcessExit
     End Sub
     Private Sub Form1_ProcessExit(ByVal sender As Object, ByVal e As System.EventArgs)
         If verbinden.Text Like "Verbunden" Then
@@ -108,10 +111,10 @@ Public Class Form1
         End If
     End Sub
     ''' <summary>
-    ''' This runs on a SerialPort worker thread. ReadLine blocks until a full line arrives. Each
+    ''' This runs on the SerialPortMonitor's thread. ReadLine blocks until a full line arrives. Each
     ''' Invoke runs one parser on the UI thread and waits for it, so the parsers run in this order.
     ''' </summary>
-    Private Sub Serial_dataReceived(ByVal sender As Object, ByVal e As System.IO.Ports.SerialDataReceivedEventArgs) Handles mySerialport.DataReceived
+    Private Sub Serial_dataReceived(ByVal sender As Object, ByVal e As System.IO.Ports.SerialDataReceivedEventArgs) Handles monitor.DataReceived
         Dim data() As String = New String(0) {}
         data(0) = CType(sender, IO.Ports.SerialPort).ReadLine
         ' Label1 only fills the delegate's Target slot; none of the parsers reads it.
@@ -686,6 +689,10 @@ Public Class Form1
 
     Private Sub serialbox_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles serialbox.SelectedIndexChanged
 
+    End Sub
+
+    Private Sub BeendenToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BeendenToolStripMenuItem.Click
+        Me.Close()
     End Sub
 
     Private Sub InfoToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles InfoToolStripMenuItem.Click
