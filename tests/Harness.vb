@@ -10,8 +10,6 @@ Friend Module Harness
 
     Private Sub Start()
         If marshal IsNot Nothing Then Return
-        Dim socat = Process.Start("socat", "pty,raw,echo=0,link=" & PortName & " pty,raw,echo=0,link=" & DeviceName)
-        AddHandler AppDomain.CurrentDomain.ProcessExit, Sub() Process.Start("kill", socat.Id.ToString()).WaitForExit()
         Dim ready As New ManualResetEvent(False)
         Dim ui As New Thread(Sub()
                                  marshal = New Control()
@@ -23,7 +21,6 @@ Friend Module Harness
         ui.SetApartmentState(ApartmentState.STA)
         ui.Start()
         ready.WaitOne()
-        Assert.True(Until(Function() IO.File.Exists(PortName) AndAlso IO.File.Exists(DeviceName)), "socat made no port")
     End Sub
 
     Friend Function Run(Of T)(ByVal work As Func(Of T)) As T
@@ -88,6 +85,27 @@ Friend Module Harness
         Assert.True(Until(Function() Not dialog.Visible), "the save dialog stayed open")
     End Sub
 End Module
+
+<CollectionDefinition("Form1")>
+Public NotInheritable Class Form1Collection
+    Implements ICollectionFixture(Of PortPair)
+End Class
+
+''' <summary>The socat pair, started before the first test and stopped after the last.</summary>
+Public NotInheritable Class PortPair
+    Implements IDisposable
+
+    Private ReadOnly socat As Process = Process.Start("socat", "pty,raw,echo=0,link=" & PortName & " pty,raw,echo=0,link=" & DeviceName)
+
+    Public Sub New()
+        Assert.True(Until(Function() IO.File.Exists(PortName) AndAlso IO.File.Exists(DeviceName)), "socat made no port")
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        Process.Start("kill", socat.Id.ToString()).WaitForExit()
+        socat.WaitForExit()
+    End Sub
+End Class
 
 ''' <summary>
 ''' A Form1 shown as the program shows it, connected to the test port when asked, and the logger's

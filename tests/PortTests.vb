@@ -33,14 +33,14 @@ Public Class PortTests
     End Sub
 
     <Fact>
-    Public Sub Header_lines_fill_time_interval_and_only_an_empty_name()
+    Public Sub Header_lines_fill_interval_and_an_empty_name_and_time_and_Send_after_a_name_is_no_meter()
         Using session As New Session()
-            session.Send("@T:1700000000", "Intervall:15", "@Bez Keller", "@Bez Dach", "Impuls:1")
-            Assert.True(session.Holds(Function(f) f.impuls.Text = "1"))
+            session.Send("Intervall:15", "@Bez Keller", "@Bez Dach", "@Send", "@T:1700000000")
+            Assert.True(session.Holds(Function(f) f.zeit.Text = Stamp))
             Run(Sub()
-                    Assert.Equal(Stamp, session.Form.zeit.Text)
                     Assert.Equal("15", session.Form.log_interval.Text)
                     Assert.Equal("Keller", session.Form.bezeichnung_text.Text)
+                    Assert.Equal(0, session.Form.logger)
                 End Sub)
         End Using
     End Sub

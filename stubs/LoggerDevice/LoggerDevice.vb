@@ -12,7 +12,8 @@ Module LoggerDevice
     Private ReadOnly random As New Random()
     Private ReadOnly gate As New Object()
     Private ReadOnly clock As Stopwatch = Stopwatch.StartNew()
-    Private clockBase As Double = (Date.Now - New Date(1970, 1, 1)).TotalSeconds
+    ' Like a logger without a set clock, it counts from 1970 until !time sets it.
+    Private clockBase As Double
     Private pulses As Integer
 
     Sub Main(ByVal args() As String)
