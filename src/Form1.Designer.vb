@@ -1691,7 +1691,7 @@ Partial Class Form1
         '
         'SaveFileDialog1
         '
-        Me.SaveFileDialog1.CheckFileExists = True
+        Me.SaveFileDialog1.CheckFileExists = False
         Me.SaveFileDialog1.Filter = " ""csv|*.csv"
         '
         'Form1

@@ -55,12 +55,8 @@ Public Class Form1
 
         Else
             locked_tab = 1
-            serialbox.Enabled = False
-            bezeichnung_text.Enabled = True
-            interval_box.Enabled = True
-            speichern.Enabled = True
-            auslesen.Enabled = True
-            loeschen.Enabled = True
+            ' The name box is cleared so that this logger's @Send and @Bez are read again.
+            bezeichnung_text.Text = ""
 
 
             ' These settings are applied before Open and replace the designer's 300 baud with
@@ -81,6 +77,12 @@ Public Class Form1
                 verbinden.BackColor = Color.Green
                 verbinden.Text = "Verbunden"
                 state = 1
+                serialbox.Enabled = False
+                bezeichnung_text.Enabled = True
+                interval_box.Enabled = True
+                speichern.Enabled = True
+                auslesen.Enabled = True
+                loeschen.Enabled = True
 
             Catch ex As Exception
                 verbinden.Text = "Error"

@@ -28,7 +28,11 @@ Public Class PortTests
     Public Sub Verbinden_without_a_port_gives_Error()
         Using session As New Session(connect:=False)
             Run(Sub() session.Form.verbinden.PerformClick())
-            Assert.Equal("Error", Run(Function() session.Form.verbinden.Text))
+            Run(Sub()
+                    Assert.Equal("Error", session.Form.verbinden.Text)
+                    Assert.True(session.Form.serialbox.Enabled)
+                    Assert.False(session.Form.speichern.Enabled Or session.Form.auslesen.Enabled Or session.Form.loeschen.Enabled Or session.Form.interval_box.Enabled Or session.Form.bezeichnung_text.Enabled)
+                End Sub)
         End Using
     End Sub
 
@@ -176,6 +180,12 @@ Public Class PortTests
             Assert.Equal("Information: Loggerdaten gespeichert, Akutualisierung dauert ca. 20s", Answer(Sub() session.Send("@SW1")))
             Assert.Equal({"!config", "bez=Zaehler", "zaehler=1", "interval=30", "OC1=1.8.1(", "OC2=1.8.2(", "BC=1"}, Enumerable.Range(0, 7).Select(Function(i) session.Received()).ToArray())
             Assert.Equal("Speichern", Run(Function() session.Form.speichern.Text))
+            Run(Sub()
+                    session.Form.verbinden.PerformClick()
+                    session.Form.verbinden.PerformClick()
+                End Sub)
+            session.Send("@Send", "@Bez Zaehler")
+            Assert.True(session.Holds(Function(f) f.logger = 1 And f.bezeichnung_text.Text = "Zaehler"), "a meter is not found again after reconnecting")
         End Using
     End Sub
 
