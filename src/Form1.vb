@@ -117,19 +117,18 @@ Public Class Form1
     ''' Invoke runs one parser on the UI thread and waits for it, so the parsers run in this order.
     ''' </summary>
     Private Sub Serial_dataReceived(ByVal sender As Object, ByVal e As System.IO.Ports.SerialDataReceivedEventArgs) Handles monitor.DataReceived
-        Dim data() As String = New String(0) {}
-        data(0) = CType(sender, IO.Ports.SerialPort).ReadLine
+        Dim line As String = CType(sender, IO.Ports.SerialPort).ReadLine
         ' Label1 only fills the delegate's Target slot; none of the parsers reads it.
-        Me.Invoke(New WriteTextDelegate(AddressOf WriteText), New Object() {Me.Label1, data(0).ToString()})
+        Me.Invoke(New WriteTextDelegate(AddressOf WriteText), New Object() {Me.Label1, line})
 
-        Me.Invoke(New WriteTextDelegate(AddressOf time), New Object() {Label1, data(0).ToString()})
-        Me.Invoke(New WriteTextDelegate(AddressOf umwelt), New Object() {Me.Label1, data(0).ToString()})
-        Me.Invoke(New WriteTextDelegate(AddressOf temperature), New Object() {Label1, data(0).ToString()})
-        Me.Invoke(New WriteTextDelegate(AddressOf impulslogger), New Object() {Label1, data(0).ToString()})
-        Me.Invoke(New WriteTextDelegate(AddressOf interval), New Object() {Label1, data(0).ToString()})
-        Me.Invoke(New WriteTextDelegate(AddressOf bezeichnung), New Object() {Label1, data(0).ToString()})
-        Me.Invoke(New WriteTextDelegate(AddressOf readout), New Object() {Label1, data(0).ToString()})
-        Me.Invoke(New WriteTextDelegate(AddressOf zaehlerlogger), New Object() {Label1, data(0).ToString()})
+        Me.Invoke(New WriteTextDelegate(AddressOf time), New Object() {Label1, line})
+        Me.Invoke(New WriteTextDelegate(AddressOf umwelt), New Object() {Me.Label1, line})
+        Me.Invoke(New WriteTextDelegate(AddressOf temperature), New Object() {Label1, line})
+        Me.Invoke(New WriteTextDelegate(AddressOf impulslogger), New Object() {Label1, line})
+        Me.Invoke(New WriteTextDelegate(AddressOf interval), New Object() {Label1, line})
+        Me.Invoke(New WriteTextDelegate(AddressOf bezeichnung), New Object() {Label1, line})
+        Me.Invoke(New WriteTextDelegate(AddressOf readout), New Object() {Label1, line})
+        Me.Invoke(New WriteTextDelegate(AddressOf zaehlerlogger), New Object() {Label1, line})
     End Sub
 
     Sub WriteText(ByVal Target As Label, ByVal text As String)
