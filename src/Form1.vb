@@ -177,7 +177,7 @@ Public Class Form1
         ' case-sensitively, the first field becomes a date, and the rest are copied after
         ' semicolons.
         If text.Contains("@>") Then
-            text = Replace(text, "@>", "", , , 0)
+            text = Replace(text, "@>", "", , , CompareMethod.Binary)
             Dim till() As String = text.Split(";")
             Dim d As Double
             ' A non-numeric first field is dropped, so that row starts with a semicolon.
@@ -188,7 +188,7 @@ Public Class Form1
 
             For i As Integer = 1 To till.Length - 1
                 read.Text += ";"
-                read.Text += till(0 + i)
+                read.Text += till(i)
             Next
             read.Text += vbCrLf
 
@@ -288,7 +288,7 @@ Public Class Form1
 
                 ' The name has CRLF removed so it stays on one line. OC1, OC2 and BC come from the
                 ' zaehlertyp presets and can be edited in the advanced fields.
-                mySerialport.WriteLine("!config" + vbCrLf + "bez=" + Replace(bezeichnung_text.Text, vbCrLf, "", , , 0) + vbCrLf + "zaehler=1" + vbCrLf + "interval=" & interval_box.SelectedItem & vbCrLf & "OC1=" & Obis1RichTextBox.Text & vbCrLf & "OC2=" & Obis2RichTextBox.Text & vbCrLf & "BC=" & BcRichTextBox.Text & vbCr)
+                mySerialport.WriteLine("!config" + vbCrLf + "bez=" + Replace(bezeichnung_text.Text, vbCrLf, "", , , CompareMethod.Binary) + vbCrLf + "zaehler=1" + vbCrLf + "interval=" & interval_box.SelectedItem & vbCrLf & "OC1=" & Obis1RichTextBox.Text & vbCrLf & "OC2=" & Obis2RichTextBox.Text & vbCrLf & "BC=" & BcRichTextBox.Text & vbCr)
 
 
                 Dim MyPromptMsg As String
@@ -542,7 +542,7 @@ Public Class Form1
 
             If logger > 1 Then
                 ' Other loggers get only name and interval, sent at once.
-                mySerialport.WriteLine("!config" + vbCrLf + "bez=" + Replace(bezeichnung_text.Text, vbCrLf, "", , , 0) + vbCrLf + "interval=" & interval_box.SelectedItem & vbCrLf)
+                mySerialport.WriteLine("!config" + vbCrLf + "bez=" + Replace(bezeichnung_text.Text, vbCrLf, "", , , CompareMethod.Binary) + vbCrLf + "interval=" & interval_box.SelectedItem & vbCrLf)
             End If
 
             If logger = 0 Then
