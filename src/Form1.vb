@@ -142,30 +142,30 @@ Public Class Form1
         text = text.Trim
         If logger = 1 Then
             ' On a meter logger the value follows "@Int". Splitting on 't' turns "@Int15" into
-            ' "@In" and "15", so till(1) is "15".
+            ' "@In" and "15", so parts(1) is "15".
             If text.Contains("@Int") Then
-                Dim till() As String = text.Split("t")
-                log_interval.Text = till(1)
+                Dim parts() As String = text.Split("t")
+                log_interval.Text = parts(1)
             End If
 
         Else
             ' Other loggers send "Intervall:15", and the part after the first colon is shown.
             If text.Contains("Intervall:") Then
-                Dim till() As String = text.Split(":")
-                log_interval.Text = till(1)
+                Dim parts() As String = text.Split(":")
+                log_interval.Text = parts(1)
             End If
         End If
     End Sub
     Sub time(ByVal Target As Label, ByVal text As String)
         text = text.Trim
         If text.Contains("@T:") Then
-            Dim till() As String = text.Split(":")
+            Dim parts() As String = text.Split(":")
             ' Every part is written to zeit in turn, so the label ends on the last one, turned
             ' into a date when it is numeric.
-            For i As Integer = 0 To till.Length - 1
-                zeit.Text = till(i)
+            For i As Integer = 0 To parts.Length - 1
+                zeit.Text = parts(i)
                 Dim d As Double
-                If IsNumeric(till(i)) AndAlso Double.TryParse(till(i), d) Then
+                If IsNumeric(parts(i)) AndAlso Double.TryParse(parts(i), d) Then
                     zeit.Text = ConvertTimestamp(d)
                 End If
             Next
@@ -178,17 +178,17 @@ Public Class Form1
         ' semicolons.
         If text.Contains("@>") Then
             text = Replace(text, "@>", "", , , CompareMethod.Binary)
-            Dim till() As String = text.Split(";")
+            Dim parts() As String = text.Split(";")
             Dim d As Double
             ' A non-numeric first field is dropped, so that row starts with a semicolon.
-            If Double.TryParse(till(0), d) Then
+            If Double.TryParse(parts(0), d) Then
                 read.Text += ConvertTimestamp(d)
                 progress.Text = ConvertTimestamp(d)
             End If
 
-            For i As Integer = 1 To till.Length - 1
+            For i As Integer = 1 To parts.Length - 1
                 read.Text += ";"
-                read.Text += till(i)
+                read.Text += parts(i)
             Next
             read.Text += vbCrLf
 
@@ -216,10 +216,10 @@ Public Class Form1
         If bezeichnung_text.Text = "" Then
             text = text.Trim
             If text.Contains("@Bez") Then
-                Dim till() As String = text.Split(" ")
+                Dim parts() As String = text.Split(" ")
                 ' The loop keeps the last space-separated word, e.g. "@Bez Keller" gives "Keller".
-                For i As Integer = 1 To till.Length - 1
-                    bezeichnung_text.Text = till(i)
+                For i As Integer = 1 To parts.Length - 1
+                    bezeichnung_text.Text = parts(i)
                 Next
             End If
         End If
@@ -233,9 +233,9 @@ Public Class Form1
         End If
         ' The checks below are not exclusive, so a single line can update several fields.
         If text.Contains("D1") Then
-            Dim till() As String = text.Split(":")
-            For i As Integer = 1 To till.Length - 1
-                Value1TextBox.Text = till(i)
+            Dim parts() As String = text.Split(":")
+            For i As Integer = 1 To parts.Length - 1
+                Value1TextBox.Text = parts(i)
             Next
         End If
         ' Every "->" line also contains ">", so the block further down adds another step and the
@@ -252,27 +252,27 @@ Public Class Form1
 
         End If
         If text.Contains("D2") Then
-            Dim till() As String = text.Split(":")
-            For i As Integer = 1 To till.Length - 1
-                Value2TextBox.Text = till(i)
+            Dim parts() As String = text.Split(":")
+            For i As Integer = 1 To parts.Length - 1
+                Value2TextBox.Text = parts(i)
             Next
         End If
         If text.Contains("@O1") Then
-            Dim till() As String = text.Split(" ")
-            For i As Integer = 1 To till.Length - 1
-                Filter1.Text = till(i)
+            Dim parts() As String = text.Split(" ")
+            For i As Integer = 1 To parts.Length - 1
+                Filter1.Text = parts(i)
             Next
         End If
         If text.Contains("/") Then
-            Dim till() As String = text.Split("/")
-            For i As Integer = 1 To till.Length - 1
-                zaehler.Text = till(i)
+            Dim parts() As String = text.Split("/")
+            For i As Integer = 1 To parts.Length - 1
+                zaehler.Text = parts(i)
             Next
         End If
         If text.Contains("@O2") Then
-            Dim till() As String = text.Split(" ")
-            For i As Integer = 1 To till.Length - 1
-                Filter2.Text = till(i)
+            Dim parts() As String = text.Split(" ")
+            For i As Integer = 1 To parts.Length - 1
+                Filter2.Text = parts(i)
             Next
         End If
         If text.Contains("@SW1") Then
@@ -306,9 +306,9 @@ Public Class Form1
 
         End If
         If text.Contains("@Baud") Then
-            Dim till() As String = text.Split(" ")
-            For i As Integer = 1 To till.Length - 1
-                BaudTextBox.Text = till(i)
+            Dim parts() As String = text.Split(" ")
+            For i As Integer = 1 To parts.Length - 1
+                BaudTextBox.Text = parts(i)
                 zaehlertyp.Enabled = True
             Next
         End If
@@ -349,7 +349,7 @@ Public Class Form1
 
     Sub temperature(ByVal Target As Label, ByVal text As String)
         text = text.Trim
-        ' These are "Sensor n:" lines. After each loop, i equals till.Length, so till(i - 1) is
+        ' These are "Sensor n:" lines. After each loop, i equals parts.Length, so parts(i - 1) is
         ' the last field.
         If text.Contains("Sensor") Then
             If locked_tab <> 0 Then
@@ -358,13 +358,13 @@ Public Class Form1
             End If
             logger = 3
             If text.Contains("1:") Then
-                Dim till() As String = text.Split(":")
+                Dim parts() As String = text.Split(":")
                 Dim i As Integer
-                For i = 0 To till.Length - 1
-                    sensor1.Text = till(i)
+                For i = 0 To parts.Length - 1
+                    sensor1.Text = parts(i)
                 Next
-                If IsNumeric(till(i - 1)) = True Then
-                    Dim d As Decimal = till(i - 1)
+                If IsNumeric(parts(i - 1)) = True Then
+                    Dim d As Decimal = parts(i - 1)
                     ' An offset of 5000 with Maximum 16000 maps -5000..11000 onto the bar, e.g.
                     ' "21" gives 5021 and "-12" gives 4988. The same holds for sensors 2 to 5.
                     Sensor1Bar.Value = d + 5000
@@ -374,49 +374,49 @@ Public Class Form1
 
             End If
             If text.Contains("2:") Then
-                Dim till() As String = text.Split(":")
+                Dim parts() As String = text.Split(":")
                 Dim i As Integer
-                For i = 0 To till.Length - 1
-                    sensor2.Text = till(i)
+                For i = 0 To parts.Length - 1
+                    sensor2.Text = parts(i)
                 Next
-                If IsNumeric(till(i - 1)) = True Then
-                    Dim d As Decimal = till(i - 1)
+                If IsNumeric(parts(i - 1)) = True Then
+                    Dim d As Decimal = parts(i - 1)
                     Sensor2Bar.Value = d + 5000
 
                 End If
             End If
             If text.Contains("3:") Then
-                Dim till() As String = text.Split(":")
+                Dim parts() As String = text.Split(":")
                 Dim i As Integer
-                For i = 0 To till.Length - 1
-                    sensor3.Text = till(i)
+                For i = 0 To parts.Length - 1
+                    sensor3.Text = parts(i)
                 Next
-                If IsNumeric(till(i - 1)) = True Then
-                    Dim d As Decimal = till(i - 1)
+                If IsNumeric(parts(i - 1)) = True Then
+                    Dim d As Decimal = parts(i - 1)
                     Sensor3Bar.Value = d + 5000
                 End If
             End If
             If text.Contains("4:") Then
-                Dim till() As String = text.Split(":")
+                Dim parts() As String = text.Split(":")
                 Dim i As Integer
-                For i = 0 To till.Length - 1
-                    sensor4.Text = till(i)
+                For i = 0 To parts.Length - 1
+                    sensor4.Text = parts(i)
                 Next
-                If IsNumeric(till(i - 1)) = True Then
-                    Dim d As Decimal = till(i - 1)
+                If IsNumeric(parts(i - 1)) = True Then
+                    Dim d As Decimal = parts(i - 1)
                     Sensor4Bar.Value = d + 5000
 
                 End If
 
             End If
             If text.Contains("5:") Then
-                Dim till() As String = text.Split(":")
+                Dim parts() As String = text.Split(":")
                 Dim i As Integer
-                For i = 0 To till.Length - 1
-                    sensor5.Text = till(i)
+                For i = 0 To parts.Length - 1
+                    sensor5.Text = parts(i)
                 Next
-                If IsNumeric(till(i - 1)) = True Then
-                    Dim d As Decimal = till(i - 1)
+                If IsNumeric(parts(i - 1)) = True Then
+                    Dim d As Decimal = parts(i - 1)
                     Sensor5Bar.Value = d + 5000
 
                 End If
@@ -432,10 +432,10 @@ Public Class Form1
                 locked_tab = 0
             End If
             logger = 4
-            Dim till() As String = text.Split(":")
+            Dim parts() As String = text.Split(":")
             Dim i As Integer
-            For i = 0 To till.Length - 1
-                impuls.Text = till(i)
+            For i = 0 To parts.Length - 1
+                impuls.Text = parts(i)
             Next
 
         End If
@@ -451,13 +451,13 @@ Public Class Form1
                 locked_tab = 0
             End If
 
-            Dim till() As String = text.Split(":")
+            Dim parts() As String = text.Split(":")
             Dim i As Integer
-            For i = 0 To till.Length - 1
-                helligkeit.Text = till(i)
+            For i = 0 To parts.Length - 1
+                helligkeit.Text = parts(i)
             Next
-            If IsNumeric(till(i - 1)) = True Then
-                Dim d As Decimal = till(i - 1)
+            If IsNumeric(parts(i - 1)) = True Then
+                Dim d As Decimal = parts(i - 1)
                 ' ToInt32 rounds to the nearest whole number with halves to even, e.g. 12.5 gives
                 ' 12.
                 bar_helligkeit.Value = System.Convert.ToInt32(d)
@@ -467,47 +467,47 @@ Public Class Form1
 
         End If
         If text.Contains("Schall:") Then
-            Dim till() As String = text.Split(":")
+            Dim parts() As String = text.Split(":")
             Dim i As Integer
-            For i = 0 To till.Length - 1
-                lautstaerke.Text = till(i)
+            For i = 0 To parts.Length - 1
+                lautstaerke.Text = parts(i)
             Next
-            If IsNumeric(till(i - 1)) = True Then
-                Dim d As Decimal = till(i - 1)
+            If IsNumeric(parts(i - 1)) = True Then
+                Dim d As Decimal = parts(i - 1)
                 bar_lautstaerke.Value = System.Convert.ToInt32(d)
             End If
         End If
         If text.Contains("Feuchtigkeit:") Then
-            Dim till() As String = text.Split(":")
+            Dim parts() As String = text.Split(":")
             Dim i As Integer
-            For i = 0 To till.Length - 1
-                feuchtigkeit.Text = till(i)
+            For i = 0 To parts.Length - 1
+                feuchtigkeit.Text = parts(i)
             Next
-            If IsNumeric(till(i - 1)) = True Then
-                Dim d As Decimal = till(i - 1)
+            If IsNumeric(parts(i - 1)) = True Then
+                Dim d As Decimal = parts(i - 1)
                 bar_feuchtigkeit.Value = System.Convert.ToInt32(d)
             End If
         End If
         If text.Contains("Temperatur:") Then
-            Dim till() As String = text.Split(":")
+            Dim parts() As String = text.Split(":")
             Dim i As Integer
-            For i = 0 To till.Length - 1
-                temperatur.Text = till(i)
+            For i = 0 To parts.Length - 1
+                temperatur.Text = parts(i)
             Next
-            If IsNumeric(till(i - 1)) = True Then
-                Dim d As Decimal = till(i - 1)
+            If IsNumeric(parts(i - 1)) = True Then
+                Dim d As Decimal = parts(i - 1)
                 ' An offset of 500 with Maximum 1600 maps -500..1100, e.g. "21" gives 521.
                 bar_temperatur.Value = d + 500
             End If
         End If
         If text.Contains("Bewegung:") Then
-            Dim till() As String = text.Split(":")
+            Dim parts() As String = text.Split(":")
             Dim i As Integer
-            For i = 0 To till.Length - 1
-                bewegung.Text = till(i)
+            For i = 0 To parts.Length - 1
+                bewegung.Text = parts(i)
             Next
             ' Any last field containing "on" counts as motion and turns the box red.
-            If till(i - 1).Contains("on") Then
+            If parts(i - 1).Contains("on") Then
                 bewegung.BackColor = Color.Red
             Else
                 bewegung.BackColor = Color.Green
