@@ -95,7 +95,7 @@ Public Class Form1
 
     End Sub
 
-    Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles loeschen.Click
+    Private Sub loeschen_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles loeschen.Click
         Dim MyPromptMsg As String
         Dim MyPromptTitle As String
         Dim MyPromptResponse As MsgBoxResult
@@ -517,7 +517,7 @@ Public Class Form1
 
     End Sub
 
-    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles speichern.Click
+    Private Sub speichern_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles speichern.Click
         ' With nothing selected, SelectedItem is Nothing, which compares as 0, so the interval
         ' message is shown.
         If interval_box.SelectedItem > 0 Then
@@ -574,7 +574,7 @@ Public Class Form1
 
     End Sub
 
-    Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles auslesen.Click
+    Private Sub auslesen_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles auslesen.Click
         ' auslesen stays disabled until readout sees "<end". A header is written only for
         ' environment and temperature loggers.
         mySerialport.WriteLine("!read" + vbCrLf)
@@ -615,7 +615,7 @@ Public Class Form1
 
     End Sub
 
-    Private Sub Button2_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
+    Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
         Obis1RichTextBox.Visible = True
         SwTextBox.Visible = True
         Filter1.Visible = True
@@ -637,7 +637,7 @@ Public Class Form1
         BcRichTextBox.Visible = True
     End Sub
 
-    Private Sub Button1_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
+    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
         Dim SaveFile As New SaveFileDialog()
 
         SaveFile.DefaultExt = "*.txt"
@@ -650,7 +650,7 @@ Public Class Form1
         End If
     End Sub
 
-    Private Sub ComboBox1_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles zaehlertyp.SelectedIndexChanged
+    Private Sub zaehlertyp_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles zaehlertyp.SelectedIndexChanged
         ' The three presets match the zaehlertyp items in order, and the strings are sent verbatim
         ' as OC1, OC2 and BC.
         If zaehlertyp.SelectedIndex = 0 Then 'Elster, L+G
