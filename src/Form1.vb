@@ -293,7 +293,6 @@ Public Class Form1
 
                 Dim MyPromptMsg As String
                 Dim MyPromptTitle As String
-                Dim MyPromptResponse As MsgBoxResult
                 Dim MyPromptButtons As MsgBoxStyle
 
                 MyPromptMsg = "Loggerdaten gespeichert, Akutualisierung dauert ca. 20s"
@@ -529,7 +528,6 @@ Public Class Form1
                 Else
                     Dim MyPromptMsg As String
                     Dim MyPromptTitle As String
-                    Dim MyPromptResponse As MsgBoxResult
                     Dim MyPromptButtons As MsgBoxStyle
 
                     MyPromptMsg = "Zählertyp nicht ausgewählt"
@@ -549,7 +547,6 @@ Public Class Form1
 
                 Dim MyPromptMsg As String
                 Dim MyPromptTitle As String
-                Dim MyPromptResponse As MsgBoxResult
                 Dim MyPromptButtons As MsgBoxStyle
 
                 MyPromptMsg = "Daten werden geladen"
@@ -561,7 +558,6 @@ Public Class Form1
         Else
             Dim MyPromptMsg As String
             Dim MyPromptTitle As String
-            Dim MyPromptResponse As MsgBoxResult
             Dim MyPromptButtons As MsgBoxStyle
 
             MyPromptMsg = "Loggerinterval nicht ausgewählt"
@@ -679,7 +675,6 @@ Public Class Form1
     Private Sub TreiberToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TreiberToolStripMenuItem.Click
         Dim MyPromptMsg As String
         Dim MyPromptTitle As String
-        Dim MyPromptResponse As MsgBoxResult
         Dim MyPromptButtons As MsgBoxStyle
 
         MyPromptMsg = "Treiber können hier bezogen werden" + vbCrLf + "http://downloads.example/logger/driver.zip"
@@ -703,7 +698,6 @@ Public Class Form1
     Private Sub DatenModemToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DatenModemToolStripMenuItem.Click
         Dim MyPromptMsg As String
         Dim MyPromptTitle As String
-        Dim MyPromptResponse As MsgBoxResult
         Dim MyPromptButtons As MsgBoxStyle
 
         MyPromptMsg = "Funktion für angeschlossenen Energielogger nicht verfügbar"
@@ -715,7 +709,6 @@ Public Class Form1
     Private Sub UploadEinstellungenToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles UploadEinstellungenToolStripMenuItem.Click
         Dim MyPromptMsg As String
         Dim MyPromptTitle As String
-        Dim MyPromptResponse As MsgBoxResult
         Dim MyPromptButtons As MsgBoxStyle
 
         MyPromptMsg = "Energiechart nicht verbunden. Bitte manuell einloggen"
