@@ -1,4 +1,4 @@
-''' <summary>The jobs of the window that need no logger.</summary>
+''' <summary>What the window does without a logger.</summary>
 <Collection("Form1")>
 Public Class FormTests
 

@@ -1,4 +1,4 @@
-''' <summary>The jobs that cross the port, with the tests playing the logger.</summary>
+''' <summary>What crosses the port, with the tests playing the logger.</summary>
 <Collection("Form1")>
 Public Class PortTests
 
